@@ -1,0 +1,59 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Test1DataSet As Test1.Test1DataSet
+    Friend WithEvents PersonalstammBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PersonalstammTableAdapter As Test1.Test1DataSetTableAdapters.PersonalstammTableAdapter
+    Friend WithEvents TableAdapterManager As Test1.Test1DataSetTableAdapters.TableAdapterManager
+    Friend WithEvents PersonalstammBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PersonalstammBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents EintrittDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents GeburtsdatumDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents NachnameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VornameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PersNummerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SteuerklasseComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents NachnameLabel2 As System.Windows.Forms.Label
+    Friend WithEvents VornameLabel2 As System.Windows.Forms.Label
+    Friend WithEvents FaktorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents KinderfreibetragComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents KirchensteuerComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents JFreibetragTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MFreibetragTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Bgruppe_PVComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Bgruppe_AVComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Bgruppe_RVComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Bgruppe_KVComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Private_KVTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Private_PVTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BBG_OstCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PV_SachsenCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PV_ZuschlagCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PausteuerCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents MinijobCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Gleitzone_RVCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents GleitzoneCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents AlterLabel As System.Windows.Forms.Label
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+
+End Class
