@@ -17,7 +17,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If Not My.Computer.FileSystem.FileExists("test1.sdf") Then
+        If Not My.Computer.FileSystem.FileExists("Test1.sdf") Then
             MessageBox.Show("Datenbankdatei Test1.sdf wurde nicht gefunden !", "Datenbankupdate abgebrochen", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
