@@ -6,41 +6,35 @@ Public Class DatenbankupdateTests
     Public Sub Update2013aTo2014FillsTheThreeGrids()
         Dim folder As String = Path.Combine(Path.GetTempPath(), "dbupdate" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
-        Dim before As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = folder
-        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
-        Try
-            Using conn As New SqliteConnection("Data Source=" & Path.Combine(folder, "Test1.sdf"))
-                conn.Open()
-                Using cmd As New SqliteCommand("CREATE TABLE Personalstamm (PersNummer INT PRIMARY KEY, Vorname NVARCHAR(30) NOT NULL, Nachname NVARCHAR(30) NOT NULL);" &
-                                               "CREATE TABLE Lohnkonto (LktoID INTEGER PRIMARY KEY AUTOINCREMENT, Persnr INT NOT NULL, Jahr INT NOT NULL, Monat NVARCHAR(10) NOT NULL);" &
-                                               "INSERT INTO Personalstamm VALUES (1, 'Max', 'Muster');" &
-                                               "INSERT INTO Lohnkonto (Persnr, Jahr, Monat) VALUES (1, 2013, 'Dezember');", conn)
-                    cmd.ExecuteNonQuery()
-                End Using
+        UseFolder(folder)
+        Using conn As New SqliteConnection("Data Source=" & Path.Combine(folder, "Test1.sdf"))
+            conn.Open()
+            Using cmd As New SqliteCommand("CREATE TABLE Personalstamm (PersNummer INT PRIMARY KEY, Vorname NVARCHAR(30) NOT NULL, Nachname NVARCHAR(30) NOT NULL);" &
+                                           "CREATE TABLE Lohnkonto (LktoID INTEGER PRIMARY KEY AUTOINCREMENT, Persnr INT NOT NULL, Jahr INT NOT NULL, Monat NVARCHAR(10) NOT NULL);" &
+                                           "INSERT INTO Personalstamm VALUES (1, 'Max', 'Muster');" &
+                                           "INSERT INTO Lohnkonto (Persnr, Jahr, Monat) VALUES (1, 2013, 'Dezember');", conn)
+                cmd.ExecuteNonQuery()
             End Using
-            Using form As New Datenbankupdate.Form1()
-                form.Show()
-                form.Button1.PerformClick()
+        End Using
+        Using form As New Datenbankupdate.Form1()
+            form.Show()
+            form.Button1.PerformClick()
 
-                Assert.True(File.Exists(Path.Combine(folder, "Sicherung_Test1.sdf")))
-                Dim stamm As DataTable = CType(form.DataGridView1.DataSource, DataSet).Tables(form.DataGridView1.DataMember)
-                Assert.Equal("Stamm", stamm.TableName)
-                Assert.Equal(1, stamm.Rows.Count)
-                Assert.Equal(0.0, CDbl(stamm.Rows(0)("VWLAG")))
-                Assert.Equal(0.0, CDbl(stamm.Rows(0)("VWLAN")))
-                Assert.Equal(1, CInt(stamm.Rows(0)("Firmennummer")))
-                Assert.False(CBool(stamm.Rows(0)("Mehrfach")))
-                Dim lkto As DataTable = CType(form.DataGridView2.DataSource, DataSet).Tables(form.DataGridView2.DataMember)
-                Assert.Equal(1, lkto.Rows.Count)
-                Assert.Equal(1, CInt(lkto.Rows(0)("Firmennummer")))
-                Dim firmen As DataTable = CType(form.DataGridView3.DataSource, DataSet).Tables(form.DataGridView3.DataMember)
-                Assert.Equal("Mustermann GmbH", firmen.Rows(0)("Firmenname"))
-                Assert.Equal(1, form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
-                Assert.Equal(1, form.DataGridView3.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
-            End Using
-        Finally
-            Environment.CurrentDirectory = before
-        End Try
+            Assert.True(File.Exists(Path.Combine(folder, "Sicherung_Test1.sdf")))
+            Dim stamm As DataTable = CType(form.DataGridView1.DataSource, DataSet).Tables(form.DataGridView1.DataMember)
+            Assert.Equal("Stamm", stamm.TableName)
+            Assert.Equal(1, stamm.Rows.Count)
+            Assert.Equal(0.0, CDbl(stamm.Rows(0)("VWLAG")))
+            Assert.Equal(0.0, CDbl(stamm.Rows(0)("VWLAN")))
+            Assert.Equal(1, CInt(stamm.Rows(0)("Firmennummer")))
+            Assert.False(CBool(stamm.Rows(0)("Mehrfach")))
+            Dim lkto As DataTable = CType(form.DataGridView2.DataSource, DataSet).Tables(form.DataGridView2.DataMember)
+            Assert.Equal(1, lkto.Rows.Count)
+            Assert.Equal(1, CInt(lkto.Rows(0)("Firmennummer")))
+            Dim firmen As DataTable = CType(form.DataGridView3.DataSource, DataSet).Tables(form.DataGridView3.DataMember)
+            Assert.Equal("Mustermann GmbH", firmen.Rows(0)("Firmenname"))
+            Assert.Equal(1, form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+            Assert.Equal(1, form.DataGridView3.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        End Using
     End Sub
 End Class

@@ -1,0 +1,59 @@
+Imports Test1
+Imports Test1.Test1DataSetTableAdapters
+
+' Jobs T1, T8, T9: Test1's main window loads its data; Firmenstamm and Dialog1 from the menu.
+Public Class ProgrammstartTests
+    <Fact>
+    Public Sub Form1LoadsTheDatabaseAndTheCompanyList()
+        CopyOfTest1()
+        Try
+            Dim main As Form1 = My.MyProject.Forms.Form1
+            main.Show()
+            Assert.Equal(1, main.Test1DataSet.Firmenstamm.Rows.Count)
+            Assert.Equal("Mustermann GmbH", main.dic(1))
+            Assert.Equal({CObj(1)}, main.FirmennummerComboBox.Items.Cast(Of Object)().ToArray())
+            Assert.Equal(main.Test1DataSet.Lohnkonto.Columns.Count, main.Spalte4ComboBox.Items.Count)
+            Assert.Same(main.Test1DataSet.Lohnkonto, main.berechnung.dv1.Table)
+        Finally
+            My.MyProject.Forms.Form1 = Nothing
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NewCompanyIsSavedAndReachesForm1sCompanyList()
+        CopyOfTest1()
+        Try
+            Dim main As Form1 = My.MyProject.Forms.Form1
+            main.Show()
+            Dim firmen As Firmenstamm = My.MyProject.Forms.Firmenstamm
+            firmen.Show()
+            firmen.BindingNavigatorAddNewItem.PerformClick()
+            Dim neu As DataRowView = CType(firmen.FirmenstammBindingSource.Current, DataRowView)
+            neu("Firmenname") = "Beispiel AG"
+            firmen.FirmenstammBindingNavigatorSaveItem.PerformClick()
+
+            Dim nummer As Integer = CInt(neu("Firmennummer"))
+            Assert.Equal("Beispiel AG", main.dic(nummer))
+            Assert.Contains(CObj(nummer), main.FirmennummerComboBox.Items.Cast(Of Object)())
+            Dim saved As New Test1DataSet.FirmenstammDataTable()
+            Call New FirmenstammTableAdapter().Fill(saved)
+            Assert.Equal("Beispiel AG", saved.FindByFirmennummer(nummer).Firmenname)
+        Finally
+            My.MyProject.Forms.Firmenstamm = Nothing
+            My.MyProject.Forms.Form1 = Nothing
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub StatutoryValuesFor2014()
+        Using dialog As New Dialog1()
+            dialog.Show()
+            dialog.ComboBox1.SelectedItem = "2014"
+            ' KV ceiling 48600 a year = 4050 a month; RV West 71400 a year; KV 8.2 + 7.3 and RV 9.45 + 9.45 percent.
+            Assert.Equal({48600.0, 4050.0}, {CDbl(dialog.DataGridView1.Rows(0).Cells(1).Value), CDbl(dialog.DataGridView1.Rows(0).Cells(2).Value)})
+            Assert.Equal(71400.0, CDbl(dialog.DataGridView1.Rows(2).Cells(1).Value))
+            Assert.Equal(15.5, CDbl(dialog.DataGridView2.Rows(0).Cells(1).Value), 6)
+            Assert.Equal(18.9, CDbl(dialog.DataGridView2.Rows(4).Cells(1).Value), 6)
+        End Using
+    End Sub
+End Class
