@@ -31,6 +31,7 @@ Public Class DataLayerTests
             ledger.Persnr = 7
             ledger.Jahr = 2014
             ledger.Monat = monat
+            ledger.Firmennummer = 1
             ds.Lohnkonto.AddLohnkontoRow(ledger)
         Next
         Manager().UpdateAll(ds)

@@ -4,9 +4,7 @@ Imports Mono.Data.Sqlite
 Public Class DatenbankupdateTests
     <Fact>
     Public Sub Update2013aTo2014FillsTheThreeGrids()
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "dbupdate" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
-        UseFolder(folder)
+        Dim folder As String = NewFolder()
         Using conn As New SqliteConnection("Data Source=" & Path.Combine(folder, "Test1.sdf"))
             conn.Open()
             Using cmd As New SqliteCommand("CREATE TABLE Personalstamm (PersNummer INT PRIMARY KEY, Vorname NVARCHAR(30) NOT NULL, Nachname NVARCHAR(30) NOT NULL);" &
@@ -35,6 +33,36 @@ Public Class DatenbankupdateTests
             Assert.Equal("Mustermann GmbH", firmen.Rows(0)("Firmenname"))
             Assert.Equal(1, form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
             Assert.Equal(1, form.DataGridView3.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        End Using
+    End Sub
+End Class
+
+' Job D3: the error paths, each answered by its message.
+Public Class DatenbankupdateFehlerTests
+    <Fact>
+    Public Sub WithoutTest1sdfNothingIsDone()
+        Dim folder As String = NewFolder()
+        Using form As New Datenbankupdate.Form1()
+            form.Show()
+            Dim captions As List(Of String) = Answered(Sub() form.Button1.PerformClick())
+            Assert.Equal({"Datenbankupdate abgebrochen"}, captions)
+            Assert.Empty(Directory.GetFiles(folder))
+            Assert.Null(form.DataGridView1.DataSource)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SecondRunKeepsTheBackupAndReportsEachStatement()
+        ' The shipped release-2014 database is updated already.
+        Dim folder As String = CopyOfTest1()
+        File.WriteAllText(Path.Combine(folder, "Sicherung_Test1.sdf"), "alt")
+        Using form As New Datenbankupdate.Form1()
+            form.Show()
+            Dim captions As List(Of String) = Answered(Sub() form.Button1.PerformClick())
+            ' The backup message, then one for each of the eight ALTER TABLE, the CREATE TABLE and the INSERT.
+            Assert.Equal({"Kopieren abgebrochen"}.Concat(Enumerable.Repeat("Abbruch", 10)), captions)
+            Assert.Equal("alt", File.ReadAllText(Path.Combine(folder, "Sicherung_Test1.sdf")))
+            Assert.Equal(1, CType(form.DataGridView3.DataSource, DataSet).Tables("Firmenstamm").Rows.Count)
         End Using
     End Sub
 End Class

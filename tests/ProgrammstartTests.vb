@@ -7,7 +7,7 @@ Public Class ProgrammstartTests
     Public Sub Form1LoadsTheDatabaseAndTheCompanyList()
         CopyOfTest1()
         Try
-            Dim main As Form1 = My.MyProject.Forms.Form1
+            Dim main As Form1 = Test1.My.MyProject.Forms.Form1
             main.Show()
             Assert.Equal(1, main.Test1DataSet.Firmenstamm.Rows.Count)
             Assert.Equal("Mustermann GmbH", main.dic(1))
@@ -15,7 +15,7 @@ Public Class ProgrammstartTests
             Assert.Equal(main.Test1DataSet.Lohnkonto.Columns.Count, main.Spalte4ComboBox.Items.Count)
             Assert.Same(main.Test1DataSet.Lohnkonto, main.berechnung.dv1.Table)
         Finally
-            My.MyProject.Forms.Form1 = Nothing
+            Test1.My.MyProject.Forms.Form1 = Nothing
         End Try
     End Sub
 
@@ -23,9 +23,9 @@ Public Class ProgrammstartTests
     Public Sub NewCompanyIsSavedAndReachesForm1sCompanyList()
         CopyOfTest1()
         Try
-            Dim main As Form1 = My.MyProject.Forms.Form1
+            Dim main As Form1 = Test1.My.MyProject.Forms.Form1
             main.Show()
-            Dim firmen As Firmenstamm = My.MyProject.Forms.Firmenstamm
+            Dim firmen As Firmenstamm = Test1.My.MyProject.Forms.Firmenstamm
             firmen.Show()
             firmen.BindingNavigatorAddNewItem.PerformClick()
             Dim neu As DataRowView = CType(firmen.FirmenstammBindingSource.Current, DataRowView)
@@ -39,8 +39,8 @@ Public Class ProgrammstartTests
             Call New FirmenstammTableAdapter().Fill(saved)
             Assert.Equal("Beispiel AG", saved.FindByFirmennummer(nummer).Firmenname)
         Finally
-            My.MyProject.Forms.Firmenstamm = Nothing
-            My.MyProject.Forms.Form1 = Nothing
+            Test1.My.MyProject.Forms.Firmenstamm = Nothing
+            Test1.My.MyProject.Forms.Form1 = Nothing
         End Try
     End Sub
 

@@ -4,17 +4,19 @@
 Public Module TestDatabase
     ''' <summary>Copies Test1.sdf into a new temp folder, makes it the DataDirectory and working folder, and returns the folder.</summary>
     Public Function CopyOfTest1() As String
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "test1db" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(folder)
+        Dim folder As String = NewFolder()
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Test1.sdf"), Path.Combine(folder, "Test1.sdf"))
-        UseFolder(folder)
         Return folder
     End Function
 
-    Public Sub UseFolder(ByVal folder As String)
+    ''' <summary>A new empty temp folder as the DataDirectory and working folder.</summary>
+    Public Function NewFolder() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "test1db" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
         Environment.CurrentDirectory = folder
         AppDomain.CurrentDomain.SetData("DataDirectory", folder)
-    End Sub
+        Return folder
+    End Function
 End Module
 
 Public Module RowDefaults
@@ -33,4 +35,22 @@ Public Module RowDefaults
             End If
         Next
     End Sub
+End Module
+
+Public Module MessageBoxes
+    ''' <summary>Runs action and closes each message box it shows; returns their captions.</summary>
+    Public Function Answered(ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)()
+        Using timer As New Timer() With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
+                                           texts.Add(box.Text)
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return texts
+    End Function
 End Module

@@ -74,7 +74,7 @@ Public Class SqlCeCommand
     ''' <summary>A SQLite command for this command's text, connection, transaction and current parameter values.</summary>
     Private Function CreateInner() As SqliteCommand
         If _connection Is Nothing OrElse _connection.Inner Is Nothing Then Throw New InvalidOperationException("The connection is not open.")
-        Dim inner As New SqliteCommand(CommandText, _connection.Inner)
+        Dim inner As New SqliteCommand(CommandText.Replace("@@IDENTITY", "last_insert_rowid()"), _connection.Inner)
         If _transaction IsNot Nothing Then inner.Transaction = _transaction.Inner
         For Each p As SqlCeParameter In _parameters
             inner.Parameters.Add(New SqliteParameter(p.ParameterName, p.DbType) With {.Value = If(p.Value, DBNull.Value)})
@@ -301,5 +301,31 @@ Public Class SqlCeDataAdapter
         Set(ByVal value As SqlCeCommand)
             MyBase.DeleteCommand = value
         End Set
+    End Property
+
+    Public Event RowUpdated As SqlCeRowUpdatedEventHandler
+
+    Protected Overrides Function CreateRowUpdatedEvent(ByVal dataRow As DataRow, ByVal command As IDbCommand, ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping) As RowUpdatedEventArgs
+        Return New SqlCeRowUpdatedEventArgs(dataRow, command, statementType, tableMapping)
+    End Function
+
+    Protected Overrides Sub OnRowUpdated(ByVal value As RowUpdatedEventArgs)
+        RaiseEvent RowUpdated(Me, CType(value, SqlCeRowUpdatedEventArgs))
+    End Sub
+End Class
+
+Public Delegate Sub SqlCeRowUpdatedEventHandler(ByVal sender As Object, ByVal e As SqlCeRowUpdatedEventArgs)
+
+Public Class SqlCeRowUpdatedEventArgs
+    Inherits RowUpdatedEventArgs
+
+    Public Sub New(ByVal row As DataRow, ByVal command As IDbCommand, ByVal statementType As StatementType, ByVal tableMapping As DataTableMapping)
+        MyBase.New(row, command, statementType, tableMapping)
+    End Sub
+
+    Public Shadows ReadOnly Property Command As SqlCeCommand
+        Get
+            Return CType(MyBase.Command, SqlCeCommand)
+        End Get
     End Property
 End Class
