@@ -1596,4 +1596,55 @@ Partial Public Class Form1
         Me.TableLayoutPanel5.Controls.Add(VWLAGLabel, 0, 7)
     End Sub
 
+    ' Firmennummer -> Firmenname, von Firmenstamm beim Speichern neu gefüllt
+    Public dic As New Dictionary(Of Integer, String)
+    ' Alter des aktuellen Mitarbeiters in ganzen Jahren, von Berechnung gelesen
+    Public nyears As Integer
+    Friend berechnung As New Berechnung()
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Firmenstamm zuerst, Lohnkonto nach Personalstamm wegen der Beziehung
+        Try
+            Me.FirmenstammTableAdapter.Fill(Me.Test1DataSet.Firmenstamm)
+            Me.PersonalstammTableAdapter.Fill(Me.Test1DataSet.Personalstamm)
+            Me.LohnkontoTableAdapter.Fill(Me.Test1DataSet.Lohnkonto)
+            Me.ReportTableAdapter.Fill(Me.Test1DataSet.Report)
+        Catch ex As Exception
+            MessageBox.Show("Die Datenbank Test1.sdf konnte nicht gelesen werden !" & vbCrLf & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+        ' Firmenliste wie in Firmenstamm.updateFirmenstamm
+        FirmennummerComboBox.Items.Clear()
+        For Each FirmenstammRow As Test1DataSet.FirmenstammRow In Me.Test1DataSet.Firmenstamm.Rows
+            FirmennummerComboBox.Items.Add(FirmenstammRow.Firmennummer)
+            dic.Add(FirmenstammRow.Firmennummer, FirmenstammRow.Firmenname)
+        Next
+        ' Spalten des Lohnkontos für die Abfragen
+        For Each column As DataColumn In Me.Test1DataSet.Lohnkonto.Columns
+            For Each combo As ComboBox In New ComboBox() {Spalte1ComboBox, Spalte2ComboBox, Spalte3ComboBox, Spalte4ComboBox}
+                combo.Items.Add(column.ColumnName)
+            Next
+        Next
+        berechnung.dv1 = New DataView(Me.Test1DataSet.Lohnkonto)
+        alterBerechnen()
+    End Sub
+
+    ''' <summary>Alter in ganzen Jahren aus dem Geburtsdatum des aktuellen Mitarbeiters.</summary>
+    Friend Sub alterBerechnen()
+        Dim geburtsdatum As Date = GeburtsdatumDateTimePicker.Value.Date
+        nyears = Today.Year - geburtsdatum.Year
+        If geburtsdatum.AddYears(nyears) > Today Then nyears -= 1
+        AlterLabel.Text = nyears.ToString
+    End Sub
+
+    Private Sub FirmenstammToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirmenstammToolStripMenuItem.Click
+        Firmenstamm.ShowDialog()
+    End Sub
+
+    Private Sub GesetzlicheWerteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GesetzlicheWerteToolStripMenuItem.Click
+        Dialog1.ShowDialog()
+    End Sub
+
+    Private Sub LohnsteuertabellenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LohnsteuertabellenToolStripMenuItem.Click
+        FormTabelle.ShowDialog()
+    End Sub
 End Class
