@@ -56,4 +56,30 @@ Public Class ProgrammstartTests
             Assert.Equal(18.9, CDbl(dialog.DataGridView2.Rows(4).Cells(1).Value), 6)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TaxTableForTwoBandsAndClassesOneAndThree()
+        Try
+            Dim tabelle As FormTabelle = Test1.My.MyProject.Forms.FormTabelle
+            tabelle.Show()
+            tabelle.CheckBox1.Checked = True
+            tabelle.CheckBox9.Checked = True
+            Dim lohnsteuer = Function(von As String) As Double()
+                                 tabelle.TextBox1.Text = von
+                                 tabelle.TextBox2.Text = CStr(CInt(von) + 50)
+                                 tabelle.TextBox3.Text = "100"
+                                 tabelle.Button1.PerformClick()
+                                 Dim rows As DataGridViewRow() = tabelle.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToArray()
+                                 ' Two bands, each with one row for class I and one for class III.
+                                 Assert.Equal({1, 3, 1, 3}, rows.Select(Function(r) CInt(r.Cells(2).Value)).ToArray())
+                                 Return rows.Select(Function(r) CDbl(r.Cells(3).Value)).ToArray()
+                             End Function
+            ' 500 a month is below the basic allowance; on 3000 class III pays less than class I.
+            Assert.Equal({0.0, 0.0, 0.0, 0.0}, lohnsteuer("500"))
+            Dim steuer3000 As Double() = lohnsteuer("3000")
+            Assert.InRange(steuer3000(1), 0.01, steuer3000(0) - 0.01)
+        Finally
+            Test1.My.MyProject.Forms.FormTabelle = Nothing
+        End Try
+    End Sub
 End Class
