@@ -314,7 +314,7 @@ Partial Class Form1
         Me.DataGridView2.Name = "DataGridView2"
         Me.DataGridView2.ReadOnly = True
         Me.DataGridView2.RowHeadersVisible = False
-        Me.DataGridView2.RowTemplate.Height = 17
+        Me.DataGridView2.RowTemplate.Height = 20
         Me.DataGridView2.Size = New System.Drawing.Size(615, 434)
         Me.DataGridView2.TabIndex = 0
         '

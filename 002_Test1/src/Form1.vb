@@ -822,7 +822,7 @@ Partial Public Class Form1
         '
         Me.PV_ZuschlagCheckBox.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.PV_ZuschlagCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.PV_ZuschlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PersonalstammBindingSource, "PVZuschlag", True))
+        Me.PV_ZuschlagCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonalstammBindingSource, "PVZuschlag", True))
         Me.PV_ZuschlagCheckBox.Location = New System.Drawing.Point(324, 5)
         Me.PV_ZuschlagCheckBox.Name = "PV_ZuschlagCheckBox"
         Me.PV_ZuschlagCheckBox.Size = New System.Drawing.Size(228, 20)
@@ -835,7 +835,7 @@ Partial Public Class Form1
         '
         Me.PV_SachsenCheckBox.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.PV_SachsenCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.PV_SachsenCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PersonalstammBindingSource, "PVSachsen", True))
+        Me.PV_SachsenCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonalstammBindingSource, "PVSachsen", True))
         Me.PV_SachsenCheckBox.Location = New System.Drawing.Point(324, 36)
         Me.PV_SachsenCheckBox.Name = "PV_SachsenCheckBox"
         Me.PV_SachsenCheckBox.Size = New System.Drawing.Size(228, 20)
@@ -878,7 +878,7 @@ Partial Public Class Form1
         '
         Me.GleitzoneCheckBox.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.GleitzoneCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.GleitzoneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PersonalstammBindingSource, "Gleitzone", True))
+        Me.GleitzoneCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonalstammBindingSource, "Gleitzone", True))
         Me.GleitzoneCheckBox.Location = New System.Drawing.Point(324, 98)
         Me.GleitzoneCheckBox.Name = "GleitzoneCheckBox"
         Me.GleitzoneCheckBox.Size = New System.Drawing.Size(228, 20)
@@ -903,7 +903,7 @@ Partial Public Class Form1
         '
         Me.BBG_OstCheckBox.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.BBG_OstCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.BBG_OstCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PersonalstammBindingSource, "BBGOst", True))
+        Me.BBG_OstCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonalstammBindingSource, "BBGOst", True))
         Me.BBG_OstCheckBox.Location = New System.Drawing.Point(324, 67)
         Me.BBG_OstCheckBox.Name = "BBG_OstCheckBox"
         Me.BBG_OstCheckBox.Size = New System.Drawing.Size(228, 20)
@@ -916,7 +916,7 @@ Partial Public Class Form1
         '
         Me.PausteuerCheckBox.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.PausteuerCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.PausteuerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PersonalstammBindingSource, "Pausteuer", True))
+        Me.PausteuerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonalstammBindingSource, "Pausteuer", True))
         Me.PausteuerCheckBox.Enabled = False
         Me.PausteuerCheckBox.Location = New System.Drawing.Point(324, 215)
         Me.PausteuerCheckBox.Name = "PausteuerCheckBox"
@@ -930,7 +930,7 @@ Partial Public Class Form1
         '
         Me.MinijobCheckBox.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.MinijobCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.MinijobCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PersonalstammBindingSource, "Minijob", True))
+        Me.MinijobCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonalstammBindingSource, "Minijob", True))
         Me.MinijobCheckBox.Location = New System.Drawing.Point(324, 186)
         Me.MinijobCheckBox.Name = "MinijobCheckBox"
         Me.MinijobCheckBox.Size = New System.Drawing.Size(228, 20)
@@ -943,7 +943,7 @@ Partial Public Class Form1
         '
         Me.Gleitzone_RVCheckBox.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.Gleitzone_RVCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Gleitzone_RVCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PersonalstammBindingSource, "GleitzoneRV", True))
+        Me.Gleitzone_RVCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonalstammBindingSource, "GleitzoneRV", True))
         Me.Gleitzone_RVCheckBox.Enabled = False
         Me.Gleitzone_RVCheckBox.Location = New System.Drawing.Point(324, 128)
         Me.Gleitzone_RVCheckBox.Name = "Gleitzone_RVCheckBox"
@@ -957,7 +957,7 @@ Partial Public Class Form1
         '
         Me.Gleit2012CheckBox.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.Gleit2012CheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.Gleit2012CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PersonalstammBindingSource, "Gleit2012", True))
+        Me.Gleit2012CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonalstammBindingSource, "Gleit2012", True))
         Me.Gleit2012CheckBox.Enabled = False
         Me.Gleit2012CheckBox.Location = New System.Drawing.Point(324, 157)
         Me.Gleit2012CheckBox.Name = "Gleit2012CheckBox"
@@ -973,7 +973,7 @@ Partial Public Class Form1
         '
         Me.MehrfachCheckBox.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.MehrfachCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.MehrfachCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PersonalstammBindingSource, "Mehrfach", True))
+        Me.MehrfachCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonalstammBindingSource, "Mehrfach", True))
         Me.MehrfachCheckBox.Location = New System.Drawing.Point(324, 244)
         Me.MehrfachCheckBox.Name = "MehrfachCheckBox"
         Me.MehrfachCheckBox.Size = New System.Drawing.Size(228, 21)
@@ -1381,7 +1381,7 @@ Partial Public Class Form1
         Me.AG_ZuschussCheckBox.Anchor = System.Windows.Forms.AnchorStyles.Left
         Me.AG_ZuschussCheckBox.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TableLayoutPanel2.SetColumnSpan(Me.AG_ZuschussCheckBox, 2)
-        Me.AG_ZuschussCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.PersonalstammBindingSource, "AGZuschuss", True))
+        Me.AG_ZuschussCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.PersonalstammBindingSource, "AGZuschuss", True))
         Me.AG_ZuschussCheckBox.Location = New System.Drawing.Point(3, 241)
         Me.AG_ZuschussCheckBox.Name = "AG_ZuschussCheckBox"
         Me.AG_ZuschussCheckBox.Size = New System.Drawing.Size(247, 20)
@@ -1609,6 +1609,10 @@ Partial Public Class Form1
             Me.PersonalstammTableAdapter.Fill(Me.Test1DataSet.Personalstamm)
             Me.LohnkontoTableAdapter.Fill(Me.Test1DataSet.Lohnkonto)
             Me.ReportTableAdapter.Fill(Me.Test1DataSet.Report)
+            ' Mono zeigt die gefüllten Tabellen erst nach ResetBindings und verliert beim Initialisieren den DataMember der Beziehung
+            Me.PersonalstammBindingSource.ResetBindings(False)
+            Me.ReportBindingSource.ResetBindings(False)
+            Me.LohnkontoBindingSource.DataMember = "FK_Personalstamm_Lohnkonto"
         Catch ex As Exception
             MessageBox.Show("Die Datenbank Test1.sdf konnte nicht gelesen werden !" & vbCrLf & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
