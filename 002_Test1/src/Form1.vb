@@ -1609,6 +1609,11 @@ Partial Public Class Form1
             Me.PersonalstammTableAdapter.Fill(Me.Test1DataSet.Personalstamm)
             Me.LohnkontoTableAdapter.Fill(Me.Test1DataSet.Lohnkonto)
             Me.ReportTableAdapter.Fill(Me.Test1DataSet.Report)
+            ' Firmenliste wie in Firmenstamm.updateFirmenstamm
+            For Each FirmenstammRow As Test1DataSet.FirmenstammRow In Me.Test1DataSet.Firmenstamm.Rows
+                FirmennummerComboBox.Items.Add(FirmenstammRow.Firmennummer)
+                dic.Add(FirmenstammRow.Firmennummer, FirmenstammRow.Firmenname)
+            Next
             ' Mono zeigt die gefüllten Tabellen erst nach ResetBindings und verliert beim Initialisieren den DataMember der Beziehung
             Me.PersonalstammBindingSource.ResetBindings(False)
             Me.ReportBindingSource.ResetBindings(False)
@@ -1616,12 +1621,6 @@ Partial Public Class Form1
         Catch ex As Exception
             MessageBox.Show("Die Datenbank Test1.sdf konnte nicht gelesen werden !" & vbCrLf & ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
-        ' Firmenliste wie in Firmenstamm.updateFirmenstamm
-        FirmennummerComboBox.Items.Clear()
-        For Each FirmenstammRow As Test1DataSet.FirmenstammRow In Me.Test1DataSet.Firmenstamm.Rows
-            FirmennummerComboBox.Items.Add(FirmenstammRow.Firmennummer)
-            dic.Add(FirmenstammRow.Firmennummer, FirmenstammRow.Firmenname)
-        Next
         ' Spalten des Lohnkontos für die Abfragen
         For Each column As DataColumn In Me.Test1DataSet.Lohnkonto.Columns
             For Each combo As ComboBox In New ComboBox() {Spalte1ComboBox, Spalte2ComboBox, Spalte3ComboBox, Spalte4ComboBox}
