@@ -61,7 +61,7 @@ Public Class SqlCeConnection
         If State = ConnectionState.Open Then Throw New InvalidOperationException("The connection is already open.")
         Dim file As String = DataSource
         If Not IO.File.Exists(file) Then Throw New SqlCeException("The database file cannot be found. [ Data Source = " & file & " ]", Nothing)
-        Inner = New SqliteConnection("Data Source=" & file & ";FailIfMissing=True")
+        Inner = New SqliteConnection("Data Source=" & file)
         Try
             Inner.Open()
         Catch ex As SqliteException
