@@ -29,7 +29,10 @@ Public Class ProgrammstartTests
             firmen.Show()
             firmen.BindingNavigatorAddNewItem.PerformClick()
             Dim neu As DataRowView = CType(firmen.FirmenstammBindingSource.Current, DataRowView)
-            neu("Firmenname") = "Beispiel AG"
+            Assert.True(neu.IsNew)
+            ' Typed into the box that "Neu" focuses, then saved without leaving it.
+            Assert.Same(firmen.FirmennameTextBox, firmen.ActiveControl)
+            firmen.FirmennameTextBox.Text = "Beispiel AG"
             firmen.FirmenstammBindingNavigatorSaveItem.PerformClick()
 
             Dim nummer As Integer = CInt(neu("Firmennummer"))
@@ -38,6 +41,7 @@ Public Class ProgrammstartTests
             Dim saved As New Test1DataSet.FirmenstammDataTable()
             Call New FirmenstammTableAdapter().Fill(saved)
             Assert.Equal("Beispiel AG", saved.FindByFirmennummer(nummer).Firmenname)
+            Assert.Equal("Mustermann GmbH", saved.FindByFirmennummer(1).Firmenname)
         Finally
             Test1.My.MyProject.Forms.Firmenstamm = Nothing
             Test1.My.MyProject.Forms.Form1 = Nothing

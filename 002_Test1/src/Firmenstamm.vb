@@ -5,6 +5,12 @@ Public Class Firmenstamm
         ' Validate pushes the focused box into its field, and EndEdit commits the current row so
         ' HasChanges can see it.
         Me.Validate()
+        ' Mono: Validate übernimmt die Eingabe im aktiven Feld nicht
+        If Me.ActiveControl IsNot Nothing Then
+            For Each b As Binding In Me.ActiveControl.DataBindings
+                b.WriteValue()
+            Next
+        End If
         Me.FirmenstammBindingSource.EndEdit()
 
         Try
@@ -32,6 +38,13 @@ Public Class Firmenstamm
             MessageBox.Show(ex.Message)
         End Try
 
+    End Sub
+
+    ' Mono: AddNew bleibt auf dem alten Datensatz stehen
+    Private Sub FirmenstammBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles FirmenstammBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(FirmenstammBindingSource(e.NewIndex), DataRowView).IsNew Then
+            FirmenstammBindingSource.Position = e.NewIndex
+        End If
     End Sub
 
     Private Sub FirmenstammBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirmenstammBindingNavigatorSaveItem.Click
