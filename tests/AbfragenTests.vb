@@ -40,8 +40,11 @@ Public Class AbfragenTests
     End Function
 
     Private Shared Function Shown(ByVal grid As DataGridView) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, DataRowView)).
-            Select(Function(v) CStr(v("Persnr") & "/" & v("Jahr") & "/" & v("Monat"))).OrderBy(Function(s) s).ToArray()
+        Return Shown(grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, DataRowView)))
+    End Function
+
+    Private Shared Function Shown(ByVal rows As IEnumerable(Of DataRowView)) As String()
+        Return rows.Select(Function(v) CStr(v("Persnr") & "/" & v("Jahr") & "/" & v("Monat"))).OrderBy(Function(s) s).ToArray()
     End Function
 
     ''' <summary>Clicks Suchen, which must show no message, and returns the rows shown.</summary>
@@ -101,20 +104,28 @@ Public Class AbfragenTests
     End Sub
 
     <Fact>
-    Public Sub PaySlipLeavesTheSelectedMonthAndNeedsASelection()
+    Public Sub PrintsGiveTheViewerTheChosenRowsKeepTheListAndNeedASelection()
         Try
             Dim form As Form1 = ShowForm1("Drucken")
             Dim grid As DataGridView = form.ReportDataGridView
-            grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.DataBoundItem("Persnr") = 1 AndAlso r.DataBoundItem("Monat") = "Februar").Cells(0)
+            Dim pick = Sub(persnr As Integer, monat As String) grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.DataBoundItem("Persnr") = persnr AndAlso r.DataBoundItem("Monat") = monat).Cells(0)
+            Dim report = Function() Shown(CType(form.ReportViewer1.LocalReport.DataSources(0).Value, DataView).Cast(Of DataRowView)())
+            pick(1, "Februar")
             Assert.Empty(Answered(AddressOf form.Button11.PerformClick))
-            Assert.Equal({"1/2014/Februar"}, Shown(grid))
-            Assert.Equal(1, form.ReportBindingSource.Count)
+            Assert.Equal({"1/2014/Februar"}, report())
+            Assert.Equal(5, Shown(grid).Length)
             Assert.Equal("Test1.Report3.rdlc", form.ReportViewer1.LocalReport.ReportEmbeddedResource)
             Assert.Equal({"1", "2014", "Februar"}, {form.LabelPersnr1.Text, form.LabelJahr1.Text, form.LabelMonat1.Text})
 
             grid.ClearSelection()
             Assert.Single(Answered(AddressOf form.Button8.PerformClick))
             Assert.Equal("Test1.Report3.rdlc", form.ReportViewer1.LocalReport.ReportEmbeddedResource)
+
+            ' A second print from the same list: the journal of another row's month.
+            pick(2, "Dezember")
+            Assert.Empty(Answered(AddressOf form.Button8.PerformClick))
+            Assert.Equal({"1/2013/Dezember", "2/2013/Dezember"}, report())
+            Assert.Equal("Test1.Lohnjournal.rdlc", form.ReportViewer1.LocalReport.ReportEmbeddedResource)
         Finally
             Test1.My.MyProject.Forms.Form1 = Nothing
         End Try

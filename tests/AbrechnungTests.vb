@@ -37,13 +37,22 @@ Public Class AbrechnungTests
     <Fact>
     Public Sub CalculationShowsGrossTaxAndNetAndRefusesMonthBeforeEntry()
         Try
-            Dim form As Form1 = Start({901, 1, 3000.0, #1/1/2013#})
+            Dim form As Form1 = Start({901, 1, 3000.0, #1/1/2013#}, {902, 3, 4000.0, #6/1/2013#})
             ShowMonth(form, #1/15/2014#)
             Assert.Equal(3000, Cell(form, 0))
             Assert.True(Cell(form, 1) < 0, "Lohnsteuer")
             Assert.Equal(-283.5, Cell(form, 7), 2) ' RV 9,45 %
             Assert.Equal(Cell(form, 0) + Cell(form, 5) + Cell(form, 10), Cell(form, 11), 2)
             Assert.Equal("", form.Label37.Text)
+
+            ' With the tab open, the navigator moves to the next employee and back.
+            form.BindingNavigatorMoveNextItem.PerformClick()
+            Assert.Equal(4000, Cell(form, 0))
+            form.AbrechnungDateTimePicker.Value = #5/15/2013#
+            Assert.StartsWith("Abrechnung vor Eintritt", form.Label37.Text)
+            form.BindingNavigatorMovePreviousItem.PerformClick()
+            Assert.Equal("", form.Label37.Text)
+            Assert.Equal(3000, Cell(form, 0))
 
             ShowMonth(form, #12/15/2012#)
             Assert.StartsWith("Abrechnung vor Eintritt", form.Label37.Text)

@@ -638,7 +638,7 @@ Partial Class Form1
         Me.Button12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button12.Location = New System.Drawing.Point(107, 3)
         Me.Button12.Name = "Button12"
-        Me.Button12.Size = New System.Drawing.Size(252, 22)
+        Me.Button12.Size = New System.Drawing.Size(252, 27)
         Me.Button12.TabIndex = 20
         Me.Button12.Text = "Verdienstabrechnung erstellen"
         Me.ToolTip1.SetToolTip(Me.Button12, "Alle Verdienstabrechnungen für das gewählte Monat/Jahr erstellen" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
@@ -669,7 +669,7 @@ Partial Class Form1
         '
         Me.Button8.Location = New System.Drawing.Point(107, 31)
         Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(252, 22)
+        Me.Button8.Size = New System.Drawing.Size(252, 27)
         Me.Button8.TabIndex = 22
         Me.Button8.Text = "Lohnjournal erstellen"
         Me.ToolTip1.SetToolTip(Me.Button8, "Lohnjournal für das gewählte Monat/Jahr erstellen" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10))
@@ -690,7 +690,7 @@ Partial Class Form1
         '
         Me.Button13.Location = New System.Drawing.Point(107, 59)
         Me.Button13.Name = "Button13"
-        Me.Button13.Size = New System.Drawing.Size(252, 22)
+        Me.Button13.Size = New System.Drawing.Size(252, 27)
         Me.Button13.TabIndex = 23
         Me.Button13.Text = "AG-journal erstellen"
         Me.ToolTip1.SetToolTip(Me.Button13, "AG-Aufwandsjournal für das gewählte Monat/Jahr erstellen")
@@ -716,7 +716,7 @@ Partial Class Form1
         Me.TableLayoutPanel8.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel8.RowStyles.Add(New System.Windows.Forms.RowStyle())
         Me.TableLayoutPanel8.RowStyles.Add(New System.Windows.Forms.RowStyle())
-        Me.TableLayoutPanel8.Size = New System.Drawing.Size(418, 89)
+        Me.TableLayoutPanel8.Size = New System.Drawing.Size(418, 95)
         Me.TableLayoutPanel8.TabIndex = 2
         '
         'Label18
@@ -765,7 +765,7 @@ Partial Class Form1
         '
         Me.Button7.Location = New System.Drawing.Point(111, 31)
         Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(248, 22)
+        Me.Button7.Size = New System.Drawing.Size(248, 27)
         Me.Button7.TabIndex = 21
         Me.Button7.Text = "Lohnjournal erstellen"
         Me.ToolTip1.SetToolTip(Me.Button7, "Lohnjournal für die angegebene Persnr und das ausgewählte Jahr erstellen")
@@ -775,7 +775,7 @@ Partial Class Form1
         '
         Me.Button9.Location = New System.Drawing.Point(111, 59)
         Me.Button9.Name = "Button9"
-        Me.Button9.Size = New System.Drawing.Size(248, 22)
+        Me.Button9.Size = New System.Drawing.Size(248, 27)
         Me.Button9.TabIndex = 22
         Me.Button9.Text = "AG-journal erstellen"
         Me.ToolTip1.SetToolTip(Me.Button9, "AG-Aufwandsjournal für die angegebene Persnr und das ausgewählte Jahr erstellen")
@@ -786,7 +786,7 @@ Partial Class Form1
         Me.Button10.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button10.Location = New System.Drawing.Point(111, 3)
         Me.Button10.Name = "Button10"
-        Me.Button10.Size = New System.Drawing.Size(248, 22)
+        Me.Button10.Size = New System.Drawing.Size(248, 27)
         Me.Button10.TabIndex = 18
         Me.Button10.Text = "Verdienstabrechnung erstellen"
         Me.ToolTip1.SetToolTip(Me.Button10, "Alle Verdienstabrechnungen für die angegebene Persnr und das ausgewählte Jahr ers" &
@@ -826,7 +826,7 @@ Partial Class Form1
         Me.Button11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button11.Location = New System.Drawing.Point(169, 3)
         Me.Button11.Name = "Button11"
-        Me.Button11.Size = New System.Drawing.Size(247, 22)
+        Me.Button11.Size = New System.Drawing.Size(247, 27)
         Me.Button11.TabIndex = 19
         Me.Button11.Text = "Verdienstabrechnung erstellen"
         Me.ToolTip1.SetToolTip(Me.Button11, "Verdienstabrechung für die ausgewählte Persnr und das angegebene Monat/Jahr erste" &

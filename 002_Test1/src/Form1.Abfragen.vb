@@ -61,7 +61,8 @@ Partial Public Class Form1
         If persnr IsNot Nothing Then persnr.Text = zeile.Persnr
         jahr.Text = zeile.Jahr
         If monat IsNot Nothing Then monat.Text = zeile.Monat
-        ReportBindingSource.Filter = String.Format(filter, zeile.Persnr, zeile.Jahr, zeile.Monat)
+        ' Der Bericht bekommt eine eigene gefilterte Sicht, die Auswahlliste behält alle Zeilen
+        ReportViewer1.LocalReport.DataSources(0).Value = New DataView(Test1DataSet.Report, String.Format(filter, zeile.Persnr, zeile.Jahr, zeile.Monat), "", DataViewRowState.CurrentRows)
         ReportViewer1.LocalReport.ReportEmbeddedResource = bericht
         ReportViewer1.RefreshReport()
     End Sub

@@ -104,6 +104,8 @@ Partial Public Class Form1
         Label5.Text = persnr
         Label6.Text = persnr
         Label7.Text = persnr
+        ' Register Abrechnung zeigt immer den angezeigten Mitarbeiter
+        If persnr <> "" AndAlso TabControl1.SelectedTab Is TabPage6 Then TabPage6_Enter(sender, e)
 
     End Sub
 
