@@ -42,14 +42,6 @@ Partial Public Class Form1
         DataGridView1.DataSource = New DataView(Test1DataSet.Lohnkonto)
     End Sub
 
-    Private Sub Wert1TextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Wert1TextBox.Enter, Wert2TextBox.Enter, Wert3TextBox.Enter, Wert4TextBox.Enter
-        CType(sender, Control).BackColor = Color.Yellow
-    End Sub
-
-    Private Sub Wert1TextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Wert1TextBox.Validated, Wert2TextBox.Validated, Wert3TextBox.Validated, Wert4TextBox.Validated
-        CType(sender, Control).BackColor = Color.White
-    End Sub
-
     ' Drucken: filter ist ein Format mit {0} = Persnr, {1} = Jahr, {2} = Monat der gewählten Report-Zeile,
     ' die Labels der Zeile des Buttons zeigen diese Werte (Nothing = keins)
     Private Sub drucken(ByVal filter As String, ByVal bericht As String, ByVal persnr As Label, ByVal jahr As Label, ByVal monat As Label)

@@ -22,14 +22,14 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub NachnameTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles AustrittDateTimePicker.Enter, AustrittTextBox.Enter, BasisPrivateKVTextBox.Enter, BasisPrivatePVTextBox.Enter, BemerkungTextBox.Enter, FaktorTextBox.Enter, JFreibetragTextBox.Enter, KrankenkasseTextBox.Enter, MFreibetragTextBox.Enter, NachnameTextBox.Enter, OrtTextBox.Enter, PLZTextBox.Enter, Private_KVTextBox.Enter, Private_PVTextBox.Enter, SVBruttoVBTextBox.Enter, SteuerIDTextBox.Enter, StrasseTextBox.Enter, UmlageU1TextBox.Enter, UmlageU2TextBox.Enter, VWLAGTextBox.Enter, VWLANTextBox.Enter, VersnrTextBox.Enter, VornameTextBox.Enter
+    Private Sub NachnameTextBox_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles AustrittDateTimePicker.Enter, AustrittTextBox.Enter, BasisPrivateKVTextBox.Enter, BasisPrivatePVTextBox.Enter, BemerkungTextBox.Enter, FaktorTextBox.Enter, JFreibetragTextBox.Enter, KrankenkasseTextBox.Enter, MFreibetragTextBox.Enter, NachnameTextBox.Enter, OrtTextBox.Enter, PLZTextBox.Enter, Private_KVTextBox.Enter, Private_PVTextBox.Enter, SVBruttoVBTextBox.Enter, SteuerIDTextBox.Enter, StrasseTextBox.Enter, UmlageU1TextBox.Enter, UmlageU2TextBox.Enter, VWLAGTextBox.Enter, VWLANTextBox.Enter, VersnrTextBox.Enter, VornameTextBox.Enter, Wert1TextBox.Enter, Wert2TextBox.Enter, Wert3TextBox.Enter, Wert4TextBox.Enter
 
         Dim ctrl As Control = CType(sender, Control)
         ctrl.BackColor = Color.Yellow
 
     End Sub
 
-    Private Sub NachnameTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles AustrittTextBox.Validated, BasisPrivateKVTextBox.Validated, BasisPrivatePVTextBox.Validated, BemerkungTextBox.Validated, FaktorTextBox.Validated, JFreibetragTextBox.Validated, KrankenkasseTextBox.Validated, MFreibetragTextBox.Validated, NachnameTextBox.Validated, OrtTextBox.Validated, PLZTextBox.Validated, Private_KVTextBox.Validated, Private_PVTextBox.Validated, SVBruttoVBTextBox.Validated, SteuerIDTextBox.Validated, StrasseTextBox.Validated, UmlageU1TextBox.Validated, UmlageU2TextBox.Validated, VWLAGTextBox.Validated, VWLANTextBox.Validated, VersnrTextBox.Validated, VornameTextBox.Validated
+    Private Sub NachnameTextBox_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles AustrittTextBox.Validated, BasisPrivateKVTextBox.Validated, BasisPrivatePVTextBox.Validated, BemerkungTextBox.Validated, FaktorTextBox.Validated, JFreibetragTextBox.Validated, KrankenkasseTextBox.Validated, MFreibetragTextBox.Validated, NachnameTextBox.Validated, OrtTextBox.Validated, PLZTextBox.Validated, Private_KVTextBox.Validated, Private_PVTextBox.Validated, SVBruttoVBTextBox.Validated, SteuerIDTextBox.Validated, StrasseTextBox.Validated, UmlageU1TextBox.Validated, UmlageU2TextBox.Validated, VWLAGTextBox.Validated, VWLANTextBox.Validated, VersnrTextBox.Validated, VornameTextBox.Validated, Wert1TextBox.Validated, Wert2TextBox.Validated, Wert3TextBox.Validated, Wert4TextBox.Validated
 
         Dim ctrl As Control = CType(sender, Control)
         ctrl.BackColor = Color.White
