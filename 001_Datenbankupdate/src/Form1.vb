@@ -31,6 +31,8 @@ Public Class Form1
             MessageBox.Show("Die Sicherungsdatei ist bereits vorhanden !", "Kopieren abgebrochen", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Catch ex As Exception
             'Nur zur Sicherheit
+            MessageBox.Show(ex.Message, "Datenbankupdate abgebrochen", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
         End Try
 
 
@@ -62,11 +64,17 @@ Public Class Form1
         execNquery(insert)
 
         ' The selects name the new columns, so they only succeed once the columns have been added.
-        conn.Open()
-        da.Fill(ds, "Stamm")
-        da1.Fill(ds, "Lkto")
-        da2.Fill(ds, "Firmenstamm")
-        conn.Close()
+        Try
+            conn.Open()
+            da.Fill(ds, "Stamm")
+            da1.Fill(ds, "Lkto")
+            da2.Fill(ds, "Firmenstamm")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        Finally
+            conn.Close()
+        End Try
         ' The grids share one DataSet and each DataMember selects its table.
         DataGridView1.DataSource = ds
         DataGridView2.DataSource = ds
