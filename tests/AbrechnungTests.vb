@@ -37,7 +37,7 @@ Public Class AbrechnungTests
     <Fact>
     Public Sub CalculationShowsGrossTaxAndNetAndRefusesMonthBeforeEntry()
         Try
-            Dim form As Form1 = Start({901, 1, 3000.0, #1/1/2013#}, {902, 3, 4000.0, #6/1/2013#})
+            Dim form As Form1 = Start({901, 1, 3000.0, #1/1/2013#}, {902, 3, 4000.0, #6/1/2013#}, {903, 1, 7000.0, #1/1/2013#})
             ShowMonth(form, #1/15/2014#)
             Assert.Equal(3000, Cell(form, 0))
             Assert.True(Cell(form, 1) < 0, "Lohnsteuer")
@@ -57,6 +57,18 @@ Public Class AbrechnungTests
             ShowMonth(form, #12/15/2012#)
             Assert.StartsWith("Abrechnung vor Eintritt", form.Label37.Text)
             Assert.False(form.GroupBox9.Visible)
+
+            ' Pension 200 a month since before 2006: 40 % of a death benefit of 1000 is free, so above the
+            ' contribution ceilings its one-off tax is that of 600 one-off pay.
+            form.PersonalstammBindingSource.Position = 2
+            Dim rentner As Test1DataSet.PersonalstammRow = form.Test1DataSet.Personalstamm.FindByPersNummer(903)
+            rentner.Versorgungsbezug = 200 : rentner.Vbezerstjahr = 200 : rentner.Sterbegeld = 1000
+            ShowMonth(form, #1/15/2014#)
+            Dim sterbegeldSteuer As Double = Cell(form, 1, 4)
+            rentner.Sterbegeld = 0 : rentner.Einmalbezug = 600
+            ShowMonth(form, #1/15/2014#)
+            Assert.True(sterbegeldSteuer < 0, "Lohnsteuer Einmal")
+            Assert.Equal(Cell(form, 1, 4), sterbegeldSteuer, 2)
         Finally
             Global.Test1.My.MyProject.Forms.Form1 = Nothing
         End Try

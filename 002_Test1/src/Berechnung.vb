@@ -668,6 +668,7 @@ Public Class Berechnung
 
         vbezm = Form1.Test1DataSet.Personalstamm(index).Vbezerstjahr
         vbezs = Form1.Test1DataSet.Personalstamm(index).Sonsterstjahr
+        vbezbsonst = vbezbso
 
         'Alter zu Beginn des Kalenderjahres
         alter = Form1.AbrechnungDateTimePicker.Value.Year - Form1.GeburtsdatumDateTimePicker.Value.Year - 1
