@@ -42,6 +42,18 @@ Public Class ProgrammstartTests
             Call New FirmenstammTableAdapter().Fill(saved)
             Assert.Equal("Beispiel AG", saved.FindByFirmennummer(nummer).Firmenname)
             Assert.Equal("Mustermann GmbH", saved.FindByFirmennummer(1).Firmenname)
+
+            ' With company 1 gone, the one company left cannot be deleted after an edit either.
+            saved.FindByFirmennummer(1).Delete()
+            Call New FirmenstammTableAdapter().Update(saved)
+            Test1.My.MyProject.Forms.Firmenstamm = Nothing
+            firmen = Test1.My.MyProject.Forms.Firmenstamm
+            firmen.Show()
+            firmen.TelefonTextBox.Select()
+            firmen.TelefonTextBox.Text = "0999 77777"
+            firmen.FirmenstammBindingNavigatorSaveItem.PerformClick()
+            Assert.Equal(1, firmen.FirmenstammBindingSource.Count)
+            Assert.False(firmen.BindingNavigatorDeleteItem.Enabled)
         Finally
             Test1.My.MyProject.Forms.Firmenstamm = Nothing
             Test1.My.MyProject.Forms.Form1 = Nothing

@@ -66,8 +66,12 @@ Public Class Firmenstamm
 
                 If result = DialogResult.Yes Then
 
-                    ' A failed save only shows its message. It does not cancel closing.
+                    ' A failed save shows its message, and closing is cancelled while Firmenstamm
+                    ' still holds unsaved changes.
                     updateFirmenstamm()
+                    If Me.Test1DataSet.Firmenstamm.GetChanges() IsNot Nothing Then
+                        e.Cancel = True
+                    End If
 
                 Else
                     ' This discards every pending change in the data set, including new rows,
@@ -87,12 +91,17 @@ Public Class Firmenstamm
         Try
 
             Me.FirmenstammTableAdapter.Fill(Me.Test1DataSet.Firmenstamm)
-            ' If the first Fill throws InvalidConstraintException, this line is skipped. The
-            ' delete check then finds no employees.
+            ' If the first Fill throws InvalidConstraintException, this line is skipped and the
+            ' handler below fills the employees instead.
             Me.PersonalstammTableAdapter.Fill(Me.Test1DataSet.Personalstamm)
 
         Catch ex As InvalidConstraintException
             'diese Exception ist beabsichtigt, muss also nicht weiter behandelt werden
+            Try
+                Me.PersonalstammTableAdapter.Fill(Me.Test1DataSet.Personalstamm)
+            Catch ex2 As Exception
+                MessageBox.Show(ex2.Message)
+            End Try
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -141,13 +150,12 @@ Public Class Firmenstamm
     Private Sub FirmenstammBindingNavigator_RefreshItems(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirmenstammBindingNavigator.RefreshItems
 
         ' Sperre Löschen, wenn nur ein Datensatz vorhanden  oder wenn Datensatz 1 angezeigt wird
+        ' This runs after every position change, so company 1 can never be deleted from the
+        ' navigator.
         Dim iRowCount As Integer = FirmenstammBindingSource.Count
         If iRowCount = 1 Then
             BindingNavigatorDeleteItem.Enabled = False
-        End If
-        ' This runs after every position change, so company 1 can never be deleted from the
-        ' navigator.
-        If FirmennummerTextBox.Text = "1" Then
+        ElseIf FirmennummerTextBox.Text = "1" Then
             BindingNavigatorDeleteItem.Enabled = False
         Else
             BindingNavigatorDeleteItem.Enabled = True
@@ -165,8 +173,11 @@ Public Class Firmenstamm
         ' Prüfen ob Personal dieser Firma in Tabelle Personalstamm vorkommt
         Dim _dv As New DataView(Me.Test1DataSet.Personalstamm)
         ' Only employee rows loaded into this data set at form load are counted.
-        _dv.RowFilter = "Firmennummer = " + FirmennummerTextBox.Text
-        rows = _dv.Count
+        Dim nr As Integer
+        If Integer.TryParse(FirmennummerTextBox.Text, nr) Then
+            _dv.RowFilter = "Firmennummer = " + FirmennummerTextBox.Text
+            rows = _dv.Count
+        End If
         If rows = 0 Then ' es ist kein Personal zugewiesen - dann kann Firma gelöscht werden
             Try
                 Me.FirmenstammBindingSource.RemoveCurrent()
@@ -182,8 +193,8 @@ Public Class Firmenstamm
 
     Private Sub FirmenstammBindingNavigatorCancelItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirmenstammBindingNavigatorCancelItem.Click
         Try
-            ' An empty required field makes EndEdit throw NoNullAllowedException. Nothing is
-            ' rejected in that case.
+            ' An empty required field makes EndEdit throw NoNullAllowedException. The current
+            ' edit is cancelled in that case.
             Me.Validate()
             FirmenstammBindingSource.EndEdit()
             If Me.Test1DataSet.HasChanges = True Then
@@ -196,7 +207,8 @@ Public Class Firmenstamm
             End If
 
         Catch ex As System.Data.NoNullAllowedException
-            'diese Exception ist erlaubt, also gibt es nichts zu tun
+            'diese Exception ist erlaubt, die aktuelle Bearbeitung wird verworfen
+            FirmenstammBindingSource.CancelEdit()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
