@@ -109,6 +109,7 @@ Public Class Tabellenberechnung
         zre4 = Double.Parse(FormTabelle.TextBox1.Text)
         zre4bis = Double.Parse(FormTabelle.TextBox2.Text)
         schritt = Double.Parse(FormTabelle.TextBox3.Text)
+        If schritt <= 0 Then Exit Sub
 
         ' msolz writes only the slot for the current zkf, so allowances that are not checked keep
         ' 0 from here.
@@ -133,8 +134,7 @@ Public Class Tabellenberechnung
         Dim lzalugstring, lzalogstring As String
         Dim rzaehler As Integer
         Dim tab As Boolean
-        ' schritt must be positive, or zre4 never grows and the loop does not end. The last band
-        ' may start up to one step above zre4bis.
+        ' The last band may start up to one step above zre4bis.
         While zre4 <= zre4bis + schritt
 
             lzalug = zre4
