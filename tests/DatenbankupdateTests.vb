@@ -1,6 +1,6 @@
 Imports Mono.Data.Sqlite
 
-' Job D2: the update of a release-2013a Test1.sdf through Datenbankupdate's own Form1.
+' The update of a release-2013a Test1.sdf through Datenbankupdate's own Form1.
 Public Class DatenbankupdateTests
     <Fact>
     Public Sub Update2013aTo2014FillsTheThreeGrids()
@@ -37,7 +37,7 @@ Public Class DatenbankupdateTests
     End Sub
 End Class
 
-' Job D3: the error paths, each answered by its message.
+' The error paths, each answered by its message.
 Public Class DatenbankupdateFehlerTests
     <Fact>
     Public Sub WithoutTest1sdfNothingIsDone()

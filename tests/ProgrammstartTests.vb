@@ -1,7 +1,7 @@
 Imports Test1
 Imports Test1.Test1DataSetTableAdapters
 
-' Jobs T1, T8, T9: Test1's main window loads its data; Firmenstamm and Dialog1 from the menu.
+' Test1's main window loads its data; Firmenstamm and Dialog1 from the menu.
 Public Class ProgrammstartTests
     <Fact>
     Public Sub Form1LoadsTheDatabaseAndTheCompanyList()

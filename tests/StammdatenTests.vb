@@ -1,4 +1,4 @@
-' Job T2: staff master data on Form1 (navigator add/delete/save, dependent fields, status labels).
+' Staff master data on Form1 (navigator add/delete/save, dependent fields, status labels).
 Imports Test1
 Imports Test1.Test1DataSetTableAdapters
 
